@@ -206,7 +206,7 @@ Public Class base
     ''' this order is started, and the program ends whether or not one was found.
     ''' </summary>
     Public Sub rungame()
-        ownerlocation = System.IO.Path.GetDirectoryName(em4cfg)
+        ownerlocation = System.IO.Path.GetDirectoryName(System.IO.Path.GetFullPath(em4cfg))
         If System.IO.File.Exists(ownerlocation + "\Em4.exe") Then
             System.Diagnostics.Process.Start(ownerlocation + "\Em4.exe")
         ElseIf System.IO.File.Exists(ownerlocation + "\Em4Deluxe.exe") Then

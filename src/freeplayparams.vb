@@ -91,6 +91,10 @@ Partial Public Class freeplayparams
     Friend WithEvents Label161 As System.Windows.Forms.Label
     Friend WithEvents TextBox160 As System.Windows.Forms.TextBox
 
+    'The chosen fp_params_*.xml file and whether it is the deluxe edition, both set in loadfile
+    Public em4freeplay As String
+    Public isdeluxe As Boolean
+
     ''' <summary>
     ''' Returns Object: the attribute text when found, or Boolean False when the file can't be read
     ''' or the node is missing. Callers must allow for both types.
