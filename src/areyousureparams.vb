@@ -13,6 +13,7 @@ Public Class areyousureparams
     Private Sub AreYouSureSaveExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AreYouSureSaveExit.Click
         ' Saving runs first, so if it throws, both forms stay open and the edits are kept.
         freeplayparams.savechanges()
+        freeplayparams.savechanges_d()
         Me.Close()
         freeplayparams.Hide()
     End Sub

@@ -26,8 +26,8 @@ Partial Public Class freeplayparams
         writefreeplayparameter("EFPHail", "MinDamagedVehicles", TextBox133.Text)
         writefreeplayparameter("EFPHail", "MaxDamagedVehicles", TextBox132.Text)
 
-        writefreeplayparameter("EFPAmokDrive", "AverageFrequency", TextBox127.Text)
-        writefreeplayparameter("EFPAmokDrive", "Worth", TextBox126.Text)
+        writefreeplayparameter("EFPAmokDrive", "AverageFrequency", TextBox124.Text)
+        writefreeplayparameter("EFPAmokDrive", "Worth", TextBox123.Text)
         writefreeplayparameter("EFPAmokDrive", "MinDurationBetweenEventsOffset", TextBox119.Text)
         writefreeplayparameter("EFPAmokDrive", "MaxPathDistance", TextBox134.Text)
 
@@ -200,8 +200,8 @@ Partial Public Class freeplayparams
         Me.TextBox133.Text = freeplayparameter("EFPHail", "MinDamagedVehicles").ToString()
         Me.TextBox132.Text = freeplayparameter("EFPHail", "MaxDamagedVehicles").ToString()
 
-        Me.TextBox127.Text = freeplayparameter("EFPAmokDrive", "AverageFrequency").ToString()
-        Me.TextBox126.Text = freeplayparameter("EFPAmokDrive", "Worth").ToString()
+        Me.TextBox124.Text = freeplayparameter("EFPAmokDrive", "AverageFrequency").ToString()
+        Me.TextBox123.Text = freeplayparameter("EFPAmokDrive", "Worth").ToString()
         Me.TextBox119.Text = freeplayparameter("EFPAmokDrive", "MinDurationBetweenEventsOffset").ToString()
         Me.TextBox134.Text = freeplayparameter("EFPAmokDrive", "MaxPathDistance").ToString()
 
@@ -276,8 +276,8 @@ Partial Public Class freeplayparams
         Me.TextBox133.Text = ds.mailmindamage.ToString()
         Me.TextBox132.Text = ds.hailmaxdamage.ToString()
 
-        Me.TextBox127.Text = ds.amokdrivefrequency.ToString()
-        Me.TextBox126.Text = ds.amokdriveworth.ToString()
+        Me.TextBox124.Text = ds.amokdrivefrequency.ToString()
+        Me.TextBox123.Text = ds.amokdriveworth.ToString()
         Me.TextBox119.Text = ds.amokdriveminduration.ToString()
         Me.TextBox134.Text = ds.amokdrivepathdistance.ToString()
 

@@ -624,7 +624,7 @@ Partial Public Class freeplayparams
         getcurrents_d()
     End Sub
 
-    Private Sub freeplayparams_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub freeplayparams_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         loadfile()
     End Sub
 

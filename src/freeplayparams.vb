@@ -202,7 +202,7 @@ Partial Public Class freeplayparams
 
         writefreeplayparameter(eventname.ToString, "Enabled", newvalue.ToString)
     End Sub
-    Private Sub freeplayparams_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub freeplayparams_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Cancelling keeps this form alive. The confirmation window decides what happens next.
         e.Cancel = True
         areyousureparams.Show()
@@ -221,7 +221,7 @@ Partial Public Class freeplayparams
         ' Groups are only ever shown here, never hidden. Without deluxe they keep whatever
         ' visibility they already had.
         If isdeluxe = True Then
-            GroupBox32.Visible = True
+            GroupBox44.Visible = True
             GroupBox36.Visible = True
             GroupBox37.Visible = True
             GroupBox35.Visible = True
