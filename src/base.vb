@@ -156,13 +156,13 @@ Public Class base
     Private Sub loaddefaults()
         ' The file stores 0 or 1, and toboolean expects "True" or "False". An entry of "1" becomes
         ' "True" and is checked, while "0", "" or any other value ends up unchecked.
-        Dim bloom = toboolean(Replace(readfromcfg("e4_bloom"), "0", "False").Replace("1", "True")) 'Replace 0 with false, 1 with True
-        Dim occlusion = toboolean(Replace(readfromcfg("e4_doocclusion"), "0", "False").Replace("1", "True")) 'Replace 0 with false, 1 with True
-        Dim gameshadows = toboolean(Replace(readfromcfg("e4_shadow"), "0", "False").Replace("1", "True"))
-        Dim objectshadows = toboolean(Replace(readfromcfg("r_obj_shadows"), "0", "False").Replace("1", "True"))
-        Dim fullscreen = toboolean(Replace(readfromcfg("r_fullscreen"), "0", "False").Replace("1", "True"))
-        Dim hardwarecursor = toboolean(Replace(readfromcfg("ui_hardwarecursor"), "0", "False").Replace("1", "True"))
-        Dim novideo = toboolean(Replace(readfromcfg("ui_novideostream"), "0", "False").Replace("1", "True"))
+        Dim bloom = toboolean(Replace(Replace(readfromcfg("e4_bloom"), "0", "False"), "1", "True")) 'Replace 0 with false, 1 with True
+        Dim occlusion = toboolean(Replace(Replace(readfromcfg("e4_doocclusion"), "0", "False"), "1", "True")) 'Replace 0 with false, 1 with True
+        Dim gameshadows = toboolean(Replace(Replace(readfromcfg("e4_shadow"), "0", "False"), "1", "True"))
+        Dim objectshadows = toboolean(Replace(Replace(readfromcfg("r_obj_shadows"), "0", "False"), "1", "True"))
+        Dim fullscreen = toboolean(Replace(Replace(readfromcfg("r_fullscreen"), "0", "False"), "1", "True"))
+        Dim hardwarecursor = toboolean(Replace(Replace(readfromcfg("ui_hardwarecursor"), "0", "False"), "1", "True"))
+        Dim novideo = toboolean(Replace(Replace(readfromcfg("ui_novideostream"), "0", "False"), "1", "True"))
         Dim e4_maxcamz = readfromcfg("e4_maxcamz")
         Dim e4_mincamz = readfromcfg("e4_mincamz")
         Dim e4_maxcampitch = readfromcfg("e4_maxcampitch")

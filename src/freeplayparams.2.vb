@@ -541,7 +541,7 @@ Partial Public Class freeplayparams
         writefreeplayparameter("EFPEventCivilcarDefect", "AverageTimeTillExplode", Me.TextBox100.Text)
         writefreeplayparameter("EFPEventShortCircuit", "InjureInhousePersons", Me.TextBox101.Text)
         writefreeplayparameter("EFPEventShortCircuit", "BurnHouse", Me.TextBox102.Text)
-        writefreeplayparameter("EFPRunningAmok", "", Me.TextBox103.Text)
+        writefreeplayparameter("EFPRunningAmok", "ShotResistance", Me.TextBox103.Text)
         writefreeplayparameter("EFPRunningAmok", "ReactionRange", Me.TextBox104.Text)
         writefreeplayparameter("EFPRunningAmok", "SightAngle", Me.TextBox105.Text)
         writefreeplayparameter("EFPRunningAmok", "ShotDuration", Me.TextBox106.Text)

@@ -320,7 +320,7 @@ Partial Public Class freeplayparams
         TextBox100.Text = (freeplayparameter("EFPEventCivilcarDefect", "AverageTimeTillExplode")).ToString
         TextBox101.Text = (freeplayparameter("EFPEventShortCircuit", "InjureInhousePersons")).ToString
         TextBox102.Text = (freeplayparameter("EFPEventShortCircuit", "BurnHouse")).ToString
-        TextBox103.Text = (freeplayparameter("EFPRunningAmok", "")).ToString
+        TextBox103.Text = (freeplayparameter("EFPRunningAmok", "ShotResistance")).ToString
         TextBox104.Text = (freeplayparameter("EFPRunningAmok", "ReactionRange")).ToString
         TextBox105.Text = (freeplayparameter("EFPRunningAmok", "SightAngle")).ToString
         TextBox106.Text = (freeplayparameter("EFPRunningAmok", "ShotDuration")).ToString

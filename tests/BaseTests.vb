@@ -42,6 +42,24 @@ Public Class BaseTests
     End Sub
 
     <Fact>
+    Public Sub StartLeavesAMissingOrEmptyTickUnchecked()
+        NewGameFolder()
+        Dim doc As New XmlDocument
+        doc.Load("em4.cfg")
+        Dim bloom As XmlNode = doc.SelectSingleNode("//*[@name='e4_bloom']")
+        bloom.ParentNode.RemoveChild(bloom)
+        doc.SelectSingleNode("//*[@name='r_fullscreen']/@value").Value = ""
+        doc.Save("em4.cfg")
+        Using window As New base
+            window.Show()
+            Assert.False(window.bloombox.Checked)
+            Assert.False(window.fullscreenbox.Checked)
+            Assert.True(window.gameshadowbox.Checked)
+            Assert.Equal("1280", window.ScreenResolutionWidthBox.Text)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub SaveWritesTicksAsOneOrZeroAndTextsAsTyped()
         NewGameFolder()
         Dim doc As New XmlDocument
