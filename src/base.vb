@@ -61,7 +61,7 @@ Public Class base
     ''' Closing the window never exits directly. The exit prompt decides, and the save buttons end
     ''' the program with End.
     ''' </summary>
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub base_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         e.Cancel = True ' Continue running
         areyousure.Show() 'Pops up the exit box
     End Sub
