@@ -24,7 +24,7 @@ Public Class base
         xmldoc.Load(Me.em4cfg)
 
         'Get the FirstNode
-        xmlnode = xmldoc.SelectSingleNode("//*[@name='" + (field.ToString) + "']/@value")
+        xmlnode = xmldoc.SelectSingleNode("//*[@name='" + field + "']/@value")
         'Try to write the node
 
         If (xmlnode IsNot Nothing) Then
@@ -48,13 +48,13 @@ Public Class base
         xmldoc.Load(Me.em4cfg)
 
         'Get the FirstNode
-        xmlnode = xmldoc.SelectSingleNode("//*[@name='" + (field.ToString) + "']/@value")
+        xmlnode = xmldoc.SelectSingleNode("//*[@name='" + field + "']/@value")
         ' A missing entry reads as an empty string, which loaddefaults turns into an unchecked box
         ' or an empty text box.
         If xmlnode Is Nothing Then
             Return ""
         End If
-        Return xmlnode.Value.ToString
+        Return xmlnode.Value
     End Function
 
     ''' <summary>
@@ -118,16 +118,16 @@ Public Class base
 
     Private Sub ScreenResolutionResetButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScreenResolutionResetButton.Click
         Dim defaultload As New defaults
-        ScreenResolutionWidthBox.Text = defaultload.screenwidth.ToString
-        ScreenResolutionHeightBox.Text = defaultload.screenheight.ToString
+        ScreenResolutionWidthBox.Text = defaultload.screenwidth
+        ScreenResolutionHeightBox.Text = defaultload.screenheight
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim defaultload As New defaults
-        TextBox1.Text = defaultload.maxcampitch.ToString
-        TextBox4.Text = defaultload.mincampitch.ToString
-        TextBox2.Text = defaultload.maxcamz.ToString
-        TextBox3.Text = defaultload.mincamz.ToString
+        TextBox1.Text = defaultload.maxcampitch
+        TextBox4.Text = defaultload.mincampitch
+        TextBox2.Text = defaultload.maxcamz
+        TextBox3.Text = defaultload.mincamz
     End Sub
 
     ''' <summary>
@@ -135,10 +135,10 @@ Public Class base
     ''' </summary>
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim defaultload As New defaults
-        TextBox1.Text = defaultload.h_maxcampitch.ToString
-        TextBox4.Text = defaultload.h_mincampitch.ToString
-        TextBox2.Text = defaultload.h_maxcamz.ToString
-        TextBox3.Text = defaultload.h_mincamz.ToString
+        TextBox1.Text = defaultload.h_maxcampitch
+        TextBox4.Text = defaultload.h_mincampitch
+        TextBox2.Text = defaultload.h_maxcamz
+        TextBox3.Text = defaultload.h_mincamz
     End Sub
 
     ''' <summary>
@@ -193,12 +193,12 @@ Public Class base
         writetocfg("ui_novideostream", Replace(Me.novideobox.Checked.ToString, "False", "0").Replace("True", "1"))
 
 
-        writetocfg("e4_maxcamz", Me.TextBox2.Text.ToString)
-        writetocfg("e4_mincamz", Me.TextBox3.Text.ToString)
-        writetocfg("e4_maxcampitch", Me.TextBox1.Text.ToString)
-        writetocfg("e4_mincampitch", Me.TextBox4.Text.ToString)
-        writetocfg("r_yres", Me.ScreenResolutionHeightBox.Text.ToString)
-        writetocfg("r_xres", Me.ScreenResolutionWidthBox.Text.ToString)
+        writetocfg("e4_maxcamz", Me.TextBox2.Text)
+        writetocfg("e4_mincamz", Me.TextBox3.Text)
+        writetocfg("e4_maxcampitch", Me.TextBox1.Text)
+        writetocfg("e4_mincampitch", Me.TextBox4.Text)
+        writetocfg("r_yres", Me.ScreenResolutionHeightBox.Text)
+        writetocfg("r_xres", Me.ScreenResolutionWidthBox.Text)
     End Sub
 
     ''' <summary>

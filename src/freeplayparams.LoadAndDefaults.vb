@@ -346,9 +346,9 @@ Partial Public Class freeplayparams
 
 
         'start
-        TextBox1.Text = (s.startingbudget).ToString
-        TextBox2.Text = (s.earnings).ToString
-        TextBox95.Text = (s.starttime).ToString
+        TextBox1.Text = (s.startingbudget)
+        TextBox2.Text = (s.earnings)
+        TextBox95.Text = (s.starttime)
 
         'fallen
         TextBox3.Text = (s.fallenfrequency)

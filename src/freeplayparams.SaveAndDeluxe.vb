@@ -265,66 +265,66 @@ Partial Public Class freeplayparams
         ' edited or stored earlier.
         Dim ds As New freeplayparamssettings
 
-        Me.TextBox130.Text = ds.birdflufrequency.ToString()
-        Me.TextBox129.Text = ds.birdfluworth.ToString()
-        Me.TextBox128.Text = ds.birdflucontamrange.ToString()
+        Me.TextBox130.Text = ds.birdflufrequency
+        Me.TextBox129.Text = ds.birdfluworth
+        Me.TextBox128.Text = ds.birdflucontamrange
 
-        Me.TextBox126.Text = ds.hailworth.ToString()
-        Me.TextBox127.Text = ds.hailfrequency.ToString()
-        Me.TextBox125.Text = ds.hailminvictims.ToString()
-        Me.TextBox131.Text = ds.hailmaxvictims.ToString()
-        Me.TextBox133.Text = ds.mailmindamage.ToString()
-        Me.TextBox132.Text = ds.hailmaxdamage.ToString()
+        Me.TextBox126.Text = ds.hailworth
+        Me.TextBox127.Text = ds.hailfrequency
+        Me.TextBox125.Text = ds.hailminvictims
+        Me.TextBox131.Text = ds.hailmaxvictims
+        Me.TextBox133.Text = ds.mailmindamage
+        Me.TextBox132.Text = ds.hailmaxdamage
 
-        Me.TextBox124.Text = ds.amokdrivefrequency.ToString()
-        Me.TextBox123.Text = ds.amokdriveworth.ToString()
-        Me.TextBox119.Text = ds.amokdriveminduration.ToString()
-        Me.TextBox134.Text = ds.amokdrivepathdistance.ToString()
+        Me.TextBox124.Text = ds.amokdrivefrequency
+        Me.TextBox123.Text = ds.amokdriveworth
+        Me.TextBox119.Text = ds.amokdriveminduration
+        Me.TextBox134.Text = ds.amokdrivepathdistance
 
-        Me.TextBox121.Text = ds.trafficjamfrequency.ToString()
-        Me.TextBox120.Text = ds.trafficjamworth.ToString()
-        Me.TextBox122.Text = ds.trafficjamnumcarsstart.ToString()
-        Me.TextBox136.Text = ds.trafficjamnumcarsfinish.ToString()
-        Me.TextBox135.Text = ds.trafficjamcountdown.ToString()
+        Me.TextBox121.Text = ds.trafficjamfrequency
+        Me.TextBox120.Text = ds.trafficjamworth
+        Me.TextBox122.Text = ds.trafficjamnumcarsstart
+        Me.TextBox136.Text = ds.trafficjamnumcarsfinish
+        Me.TextBox135.Text = ds.trafficjamcountdown
 
-        Me.TextBox145.Text = ds.hydrantfrequency.ToString()
-        Me.TextBox144.Text = ds.hydrantworth.ToString()
+        Me.TextBox145.Text = ds.hydrantfrequency
+        Me.TextBox144.Text = ds.hydrantworth
 
-        Me.TextBox118.Text = ds.sabotagefrequency.ToString()
-        Me.TextBox117.Text = ds.sabotageworth.ToString()
-        Me.TextBox116.Text = ds.sabotageminduration.ToString()
-        Me.TextBox137.Text = ds.sabotagetime.ToString()
-        Me.TextBox138.Text = ds.sabotagewait.ToString()
-        Me.TextBox139.Text = ds.sabotageexplode.ToString()
+        Me.TextBox118.Text = ds.sabotagefrequency
+        Me.TextBox117.Text = ds.sabotageworth
+        Me.TextBox116.Text = ds.sabotageminduration
+        Me.TextBox137.Text = ds.sabotagetime
+        Me.TextBox138.Text = ds.sabotagewait
+        Me.TextBox139.Text = ds.sabotageexplode
 
-        Me.TextBox142.Text = ds.sniperfrequency.ToString()
-        Me.TextBox141.Text = ds.sniperworth.ToString()
-        Me.TextBox140.Text = ds.sniperminduration.ToString()
+        Me.TextBox142.Text = ds.sniperfrequency
+        Me.TextBox141.Text = ds.sniperworth
+        Me.TextBox140.Text = ds.sniperminduration
 
-        Me.TextBox160.Text = ds.electricshockfrequency.ToString()
-        Me.TextBox159.Text = ds.electricshockworth.ToString()
-        Me.TextBox158.Text = ds.electricshockradius.ToString()
+        Me.TextBox160.Text = ds.electricshockfrequency
+        Me.TextBox159.Text = ds.electricshockworth
+        Me.TextBox158.Text = ds.electricshockradius
 
-        Me.TextBox147.Text = ds.missingfrequency.ToString()
-        Me.TextBox146.Text = ds.missingworth.ToString()
-        Me.TextBox143.Text = ds.missinginjure.ToString()
+        Me.TextBox147.Text = ds.missingfrequency
+        Me.TextBox146.Text = ds.missingworth
+        Me.TextBox143.Text = ds.missinginjure
 
-        Me.TextBox150.Text = ds.homocidefrequency.ToString()
-        Me.TextBox149.Text = ds.homocideworth.ToString()
-        Me.TextBox148.Text = ds.homocideattract.ToString()
+        Me.TextBox150.Text = ds.homocidefrequency
+        Me.TextBox149.Text = ds.homocideworth
+        Me.TextBox148.Text = ds.homocideattract
 
-        Me.TextBox153.Text = ds.cloudfrequency.ToString()
-        Me.TextBox152.Text = ds.cloudworth.ToString()
-        Me.TextBox151.Text = ds.cloudcontam.ToString()
+        Me.TextBox153.Text = ds.cloudfrequency
+        Me.TextBox152.Text = ds.cloudworth
+        Me.TextBox151.Text = ds.cloudcontam
 
-        Me.TextBox156.Text = ds.zombiefrequency.ToString()
-        Me.TextBox155.Text = ds.zombieworth.ToString()
-        Me.TextBox154.Text = ds.zombieignoredate.ToString()
+        Me.TextBox156.Text = ds.zombiefrequency
+        Me.TextBox155.Text = ds.zombieworth
+        Me.TextBox154.Text = ds.zombieignoredate
 
-        Me.TextBox115.Text = ds.sylvesterfrequency.ToString()
-        Me.TextBox114.Text = ds.sylvesterworth.ToString()
-        Me.TextBox97.Text = ds.sylvesterduration.ToString()
-        Me.TextBox157.Text = ds.sylvesterignoredate.ToString()
+        Me.TextBox115.Text = ds.sylvesterfrequency
+        Me.TextBox114.Text = ds.sylvesterworth
+        Me.TextBox97.Text = ds.sylvesterduration
+        Me.TextBox157.Text = ds.sylvesterignoredate
     End Sub
 
     ''' <summary>

@@ -111,10 +111,10 @@ Partial Public Class freeplayparams
 
             ' The field name goes straight into the XPath, so it must be a plain element name. For
             ' example, "X" selects //freeplayparameters/X/@value.
-            xNode = xDoc.SelectSingleNode("//freeplayparameters/" & field.ToString & "/@value")
+            xNode = xDoc.SelectSingleNode("//freeplayparameters/" & field & "/@value")
             ' A missing node leaves xNode as Nothing. The exception is caught below and False is
             ' returned.
-            basefreeplayparameter = xNode.Value.ToString
+            basefreeplayparameter = xNode.Value
         Catch ex As Exception
             basefreeplayparameter = False
         End Try
@@ -126,8 +126,8 @@ Partial Public Class freeplayparams
             xDoc.XmlResolver = Nothing
             xDoc.Load(em4freeplay)
 
-            xNode = xDoc.SelectSingleNode("//freeplayparameters/events/" & eventname.ToString & "/" & field.ToString & "/@value")
-            freeplayparameter = xNode.Value.ToString
+            xNode = xDoc.SelectSingleNode("//freeplayparameters/events/" & eventname & "/" & field & "/@value")
+            freeplayparameter = xNode.Value
         Catch ex As Exception
             freeplayparameter = False
         End Try
@@ -166,7 +166,7 @@ Partial Public Class freeplayparams
         xDoc.XmlResolver = Nothing
         xDoc.Load(em4freeplay)
 
-        xNode = xDoc.SelectSingleNode("//freeplayparameters/" & field.ToString & "/@value")
+        xNode = xDoc.SelectSingleNode("//freeplayparameters/" & field & "/@value")
         If Not xNode Is Nothing Then
             xNode.Value = value
         End If
@@ -180,7 +180,7 @@ Partial Public Class freeplayparams
         xDoc.XmlResolver = Nothing
         xDoc.Load(em4freeplay)
 
-        xNode = xDoc.SelectSingleNode("//freeplayparameters/events/" & eventname.ToString & "/" & field.ToString & "/@value")
+        xNode = xDoc.SelectSingleNode("//freeplayparameters/events/" & eventname & "/" & field & "/@value")
         If Not xNode Is Nothing Then
             xNode.Value = value
         End If
@@ -200,7 +200,7 @@ Partial Public Class freeplayparams
             newvalue = "0"
         End If
 
-        writefreeplayparameter(eventname.ToString, "Enabled", newvalue.ToString)
+        writefreeplayparameter(eventname, "Enabled", newvalue)
     End Sub
     Private Sub freeplayparams_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Cancelling keeps this form alive. The confirmation window decides what happens next.
