@@ -1,12 +1,9 @@
 Imports System.Xml
-Imports System.Xml.XPath
 
 Public Class base
     'Stuff the user cant edit on screen is just hardcoded
 
     'External config file
-    Dim xmldoc As XPathDocument
-    Dim xmlnav As XPathNavigator
     Dim em4cfg As String
     Public ownerlocation As String
     ''' <summary>
