@@ -50,7 +50,7 @@ Partial Class base
         Me.Button3 = New System.Windows.Forms.Button()
         Me.ShowFPSCheckbox = New System.Windows.Forms.CheckBox()
         Me.Label6 = New System.Windows.Forms.Label()
-        Me.FullScreenCheckbox = New System.Windows.Forms.CheckBox()
+        Me.TutorialCheckbox = New System.Windows.Forms.CheckBox()
         Me.Panel4 = New System.Windows.Forms.Panel()
         Me.Button4 = New System.Windows.Forms.Button()
         Me.novideobox = New System.Windows.Forms.CheckBox()
@@ -361,7 +361,7 @@ Partial Class base
         Me.Panel3.Controls.Add(Me.Button3)
         Me.Panel3.Controls.Add(Me.ShowFPSCheckbox)
         Me.Panel3.Controls.Add(Me.Label6)
-        Me.Panel3.Controls.Add(Me.FullScreenCheckbox)
+        Me.Panel3.Controls.Add(Me.TutorialCheckbox)
         Me.Panel3.Font = New System.Drawing.Font("Arial Rounded MT Bold", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Panel3.ForeColor = System.Drawing.Color.White
         Me.Panel3.Location = New System.Drawing.Point(12, 452)
@@ -409,16 +409,16 @@ Partial Class base
         Me.Label6.TabIndex = 12
         Me.Label6.Text = "Other Tweaks"
         '
-        'FullScreenCheckbox
+        'TutorialCheckbox
         '
-        Me.FullScreenCheckbox.AutoSize = True
-        Me.FullScreenCheckbox.BackColor = System.Drawing.Color.Transparent
-        Me.FullScreenCheckbox.Location = New System.Drawing.Point(16, 41)
-        Me.FullScreenCheckbox.Name = "FullScreenCheckbox"
-        Me.FullScreenCheckbox.Size = New System.Drawing.Size(77, 19)
-        Me.FullScreenCheckbox.TabIndex = 3
-        Me.FullScreenCheckbox.Text = "Tutorial"
-        Me.FullScreenCheckbox.UseVisualStyleBackColor = False
+        Me.TutorialCheckbox.AutoSize = True
+        Me.TutorialCheckbox.BackColor = System.Drawing.Color.Transparent
+        Me.TutorialCheckbox.Location = New System.Drawing.Point(16, 41)
+        Me.TutorialCheckbox.Name = "TutorialCheckbox"
+        Me.TutorialCheckbox.Size = New System.Drawing.Size(77, 19)
+        Me.TutorialCheckbox.TabIndex = 3
+        Me.TutorialCheckbox.Text = "Tutorial"
+        Me.TutorialCheckbox.UseVisualStyleBackColor = False
         '
         'Panel4
         '
@@ -592,7 +592,7 @@ Partial Class base
     Friend WithEvents ScreenResolutionWidthBox As System.Windows.Forms.TextBox
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents FullScreenCheckbox As System.Windows.Forms.CheckBox
+    Friend WithEvents TutorialCheckbox As System.Windows.Forms.CheckBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
